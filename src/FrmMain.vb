@@ -379,6 +379,7 @@ Partial Public Class FrmMain
                      "PicCastle", "PicJingu", "PicDome", "PicKoala"
                 Case Else
                     Me.Controls.Remove(ctrl)
+                    ctrl.Image.Dispose()
                     ctrl.Dispose()
             End Select
         Next
