@@ -178,7 +178,7 @@ Partial Class FrmMain
         Me.Label248 = New System.Windows.Forms.Label()
         Me.Label249 = New System.Windows.Forms.Label()
         Me.Label250 = New System.Windows.Forms.Label()
-        Me.BtnEixt = New System.Windows.Forms.Button()
+        Me.BtnExit = New System.Windows.Forms.Button()
         Me.LblSenroKD01 = New System.Windows.Forms.Label()
         Me.Label252 = New System.Windows.Forms.Label()
         Me.Label253 = New System.Windows.Forms.Label()
@@ -2061,16 +2061,16 @@ Partial Class FrmMain
         Me.Label250.TabIndex = 265
         Me.Label250.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'BtnEixt
+        'BtnExit
         '
-        Me.BtnEixt.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.BtnEixt.Font = New System.Drawing.Font("MS UI Gothic", 10.0!)
-        Me.BtnEixt.Location = New System.Drawing.Point(1101, 12)
-        Me.BtnEixt.Name = "BtnEixt"
-        Me.BtnEixt.Size = New System.Drawing.Size(80, 40)
-        Me.BtnEixt.TabIndex = 266
-        Me.BtnEixt.Text = "終了"
-        Me.BtnEixt.UseVisualStyleBackColor = False
+        Me.BtnExit.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.BtnExit.Font = New System.Drawing.Font("MS UI Gothic", 10.0!)
+        Me.BtnExit.Location = New System.Drawing.Point(1101, 12)
+        Me.BtnExit.Name = "BtnExit"
+        Me.BtnExit.Size = New System.Drawing.Size(80, 40)
+        Me.BtnExit.TabIndex = 266
+        Me.BtnExit.Text = "終了"
+        Me.BtnExit.UseVisualStyleBackColor = False
         '
         'LblSenroKD01
         '
@@ -3281,7 +3281,7 @@ Partial Class FrmMain
         Me.Controls.Add(Me.Label256)
         Me.Controls.Add(Me.Label257)
         Me.Controls.Add(Me.LblSenroKD01)
-        Me.Controls.Add(Me.BtnEixt)
+        Me.Controls.Add(Me.BtnExit)
         Me.Controls.Add(Me.Label250)
         Me.Controls.Add(Me.Label245)
         Me.Controls.Add(Me.Label246)
@@ -3626,7 +3626,7 @@ Partial Class FrmMain
     Friend WithEvents Label248 As System.Windows.Forms.Label
     Friend WithEvents Label249 As System.Windows.Forms.Label
     Friend WithEvents Label250 As System.Windows.Forms.Label
-    Friend WithEvents BtnEixt As System.Windows.Forms.Button
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
     Friend WithEvents LblSenroKD01 As System.Windows.Forms.Label
     Friend WithEvents Label252 As System.Windows.Forms.Label
     Friend WithEvents Label253 As System.Windows.Forms.Label

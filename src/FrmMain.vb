@@ -22,7 +22,7 @@ Partial Public Class FrmMain
         InitializePawn()
     End Sub
 
-    Private Sub BtnEixt_Click(sender As Object, e As EventArgs) Handles BtnEixt.Click
+    Private Sub BtnExit_Click(sender As Object, e As EventArgs) Handles BtnExit.Click
         Dim result As DialogResult =
             MessageBox.Show("ゲームを終了しますか？", "確認",
                             MessageBoxButtons.YesNo, MessageBoxIcon.Question)

@@ -290,10 +290,10 @@ Public Class FrmMainTest
     <Fact>
     Public Sub ExitAsksFirst()
         Answer("No")
-        Click("BtnEixt")
+        Click("BtnExit")
         Assert.True(form.Visible)
         Answer("Yes")
-        Click("BtnEixt")
+        Click("BtnExit")
         Assert.True(form.IsDisposed)
     End Sub
 End Class
