@@ -531,12 +531,12 @@ Partial Public Class FrmMain
             ' The box is placed 60 px right of and 19 px above the station's Location. That
             ' Location is relative to the station's parent, but the box is added to the form, so
             ' they line up only for stations placed directly on the form.
-            Dim ptChk As Point = New Point(pt.X + &H3C, pt.Y - &H13)
+            Dim ptChk As Point = New Point(pt.X + 60, pt.Y - 19)
             Dim lblChk As New Label
             lblChk.Name = $"LblChk{idxCtrl.ToString()}"
             idxCtrl += 1
             lblChk.Location = ptChk
-            lblChk.Size = New Size(&H14, &H14)
+            lblChk.Size = New Size(20, 20)
             lblChk.BackColor = Color.White
             lblChk.BorderStyle = BorderStyle.FixedSingle
             lblChk.AutoSize = False
@@ -547,12 +547,12 @@ Partial Public Class FrmMain
             ' A transfer station gets a second box at its left edge, so it can hold two marks, and
             ' each mark counts as one point.
             If eki.BackColor = COLOR_NORIKAE Then
-                ptChk = New Point(pt.X, pt.Y - &H13)
+                ptChk = New Point(pt.X, pt.Y - 19)
                 Dim lblChk2 As New Label
                 lblChk2.Name = $"LblChk{idxCtrl.ToString()}"
                 idxCtrl += 1
                 lblChk2.Location = ptChk
-                lblChk2.Size = New Size(&H14, &H14)
+                lblChk2.Size = New Size(20, 20)
                 lblChk2.BackColor = Color.White
                 lblChk2.BorderStyle = BorderStyle.FixedSingle
                 lblChk2.AutoSize = False
