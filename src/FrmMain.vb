@@ -526,8 +526,7 @@ Partial Public Class FrmMain
                      ctrl.Name.StartsWith("LblEkiKD")) Then
                 Continue For
             End If
-            Dim eki As Control = ctrl
-            Dim pt As Point = eki.Location
+            Dim pt As Point = ctrl.Location
             ' The box is placed 60 px right of and 19 px above the station's Location. That
             ' Location is relative to the station's parent, but the box is added to the form, so
             ' they line up only for stations placed directly on the form.
@@ -546,7 +545,7 @@ Partial Public Class FrmMain
 
             ' A transfer station gets a second box at its left edge, so it can hold two marks, and
             ' each mark counts as one point.
-            If eki.BackColor = COLOR_NORIKAE Then
+            If ctrl.BackColor = COLOR_NORIKAE Then
                 ptChk = New Point(pt.X, pt.Y - 19)
                 Dim lblChk2 As New Label
                 lblChk2.Name = $"LblChk{idxCtrl.ToString()}"
@@ -622,11 +621,10 @@ Partial Public Class FrmMain
         Dim cntBlue As Integer = 0
         For Each ctrl In GetAllControls(Me)
             If ctrl.Name.StartsWith("LblChk") Then
-                Dim targetColor As Color = ctrl.BackColor
                 ' Select Case compares Color values with Color equality, which also compares the
                 ' colour's name, so Color.Red never equals Color.FromArgb(255, 0, 0); check boxes
                 ' must be painted with these same named colours to be counted.
-                Select Case targetColor
+                Select Case ctrl.BackColor
                     Case Color.Red
                         cntRed += 1
                     Case Color.Green
